@@ -1,0 +1,49 @@
+Namespace Materials
+Partial Class PeriodicTable
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents ElementDisplay87 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay88 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay89 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay90 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay91 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay92 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay93 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay94 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay95 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay96 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay97 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay98 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay99 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay100 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay101 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay102 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay103 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay104 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay105 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay106 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay107 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay108 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay109 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay110 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay111 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay112 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay113 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay114 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay115 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay116 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay117 As Materials.ElementDisplay
+    Friend WithEvents ElementDisplay118 As Materials.ElementDisplay
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+
+    Public Event Clicked As PeriodicTable.ClickedEventHandler
+End Class
+End Namespace
