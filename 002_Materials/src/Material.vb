@@ -26,6 +26,30 @@ Public Class Periodic_Table
 
     End Sub
 
+    ''' <summary>
+    ''' Fills Elements from the embedded Elements.csv the first time the class is used, once.
+    ''' </summary>
+    Shared Sub New()
+        Using Reader As New IO.StreamReader(GetType(Periodic_Table).Assembly.GetManifestResourceStream("Elements.csv"))
+            Do Until Reader.EndOfStream
+                Dim Line As String = Reader.ReadLine()
+                If Line.StartsWith("#") Then Continue Do
+                Dim F() As String = Line.Split(","c)
+                Elements.Add(New Element With {.Atomic_Number = F(0), .Name = F(1), .Symbol = F(2), .Atomic_Mass = Number(F(3)),
+                    .Density = Number(F(4)), .Melting_Point = Number(F(5)), .Boiling_Point = Number(F(6)), .Group = Number(F(7)),
+                    .Period = F(8), .Series = F(9), .Block = F(10), .Phase = If(F(11) = "", Nothing, F(11)),
+                    .Electronegativity = Number(F(12)), .Ionization_Energies = Number(F(13)), .Atomic_Radius = Number(F(14)),
+                    .Van_Der_Waals_Radius = Number(F(15)), .Covalent_Radius = Number(F(16)), .Valence = F(17)})
+            Loop
+        End Using
+    End Sub
+
+    ' An empty field is an unknown value.
+    Private Shared Function Number(ByVal Field As String) As Double?
+        If Field = "" Then Return Nothing
+        Return Double.Parse(Field, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
     Public Shared Function ChooseElement() As Element
         Dim FormChooseElement As New FormChooseElement
         FormChooseElement.ShowDialog()
