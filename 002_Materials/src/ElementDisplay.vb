@@ -12,7 +12,8 @@ Public Class ElementDisplay
         Data = Periodic_Table.Elements(Atomic_Number - 1)
     End Sub
     ''' <summary>
-    ''' Only 0 and 1 are handled; any other value leaves the tile as it was.
+    ''' 0 shows the series, 1 the boiling point, 2 the melting point and 3 the valence electrons;
+    ''' any other value leaves the tile as it was.
     ''' </summary>
     Public Sub ShowDisplay(ByVal Type As Integer)
         Select Case Type
@@ -48,7 +49,7 @@ Public Class ElementDisplay
                     Case Else
                         BackColor = Color.Red
                 End Select
-            Case 1
+            Case 1, 2
                 TopText.Text = Data.Boiling_Point
                 CenterText.Text = Data.Symbol
                 BottomText.Text = Data.Melting_Point
@@ -56,8 +57,8 @@ Public Class ElementDisplay
                 ' Val reads only the leading number, so text without one counts as 0 and shows
                 ' white. Shared bounds go to the first matching case, so 100 falls in the 0.000001
                 ' To 100 band. Anything below -300 or above 4000 ends in Case Else and shows full
-                ' red.
-                Select Case Val(Data.Boiling_Point)
+                ' red. 1 colours by the boiling point, 2 by the melting point.
+                Select Case Val(If(Type = 1, Data.Boiling_Point, Data.Melting_Point))
                     Case -300 To -200
                         BackColor = Color.FromArgb(0, 0, 255)
                     Case -200 To -100
@@ -81,6 +82,13 @@ Public Class ElementDisplay
                     Case Else
                         BackColor = Color.FromArgb(255, 0, 0)
                 End Select
+            Case 3
+                TopText.Text = Data.Valence
+                CenterText.Text = Data.Symbol
+                BottomText.Text = ""
+
+                ' A deeper green for each valence electron, up to 12.
+                BackColor = Color.FromArgb(255 - 20 * Data.Valence, 255, 255 - 20 * Data.Valence)
         End Select
     End Sub
 
