@@ -670,10 +670,6 @@ Partial Public Class PeriodicTable
         RaiseEvent Clicked(96)
     End Sub
 
-    ''' <summary>
-    ''' This is the highest tile with a click handler. Clicks on tiles 98 to 118 raise no Clicked
-    ''' event on this control, so the host is never told about those elements.
-    ''' </summary>
     Private Sub ElementDisplay97_Clicked() Handles ElementDisplay97.Clicked
         RaiseEvent Clicked(97)
     End Sub
