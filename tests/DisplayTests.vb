@@ -70,7 +70,7 @@ Public Class DisplayTests
         Assert.Equal(Color.FromArgb(135, 255, 135).ToArgb(), Tile.BackColor.ToArgb())
     End Sub
 
-    ''' <summary>Opens the chooser through Choose, clicks tile N once it is up, and returns the choice.</summary>
+    ''' <summary>Opens the chooser through Choose, clicks tile N (none for 0) once it is up, and returns the choice.</summary>
     Private Shared Function ChooseByClicking(ByVal Choose As Func(Of Element), ByVal N As Integer) As Element
         Dim Clock As New Timer With {.Interval = 200}
         AddHandler Clock.Tick,
@@ -79,7 +79,7 @@ Public Class DisplayTests
                 Dim Chooser = Application.OpenForms.OfType(Of FormChooseElement)().Single()
                 ' A failure here must not stop the dialog's message loop: the caller's assert tells.
                 Try
-                    ClickTile(Chooser.Controls("PeriodicTable1"), N)
+                    If N > 0 Then ClickTile(Chooser.Controls("PeriodicTable1"), N)
                 Catch
                 Finally
                     Chooser.Close()
@@ -91,7 +91,10 @@ Public Class DisplayTests
 
     <Fact>
     Public Sub ChooserReturnsTheClickedElement()
+        ' Each chooser closed without a click (0) after an earlier choice: nothing is chosen.
         Assert.Equal("Au", ChooseByClicking(AddressOf Global.Materials.Materials.ChooseElement, 79).Symbol)
+        Assert.Null(ChooseByClicking(AddressOf Periodic_Table.ChooseElement, 0))
         Assert.Equal("Hg", ChooseByClicking(AddressOf Periodic_Table.ChooseElement, 80).Symbol)
+        Assert.Null(ChooseByClicking(AddressOf Global.Materials.Materials.ChooseElement, 0))
     End Sub
 End Class

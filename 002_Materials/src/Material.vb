@@ -4,9 +4,11 @@ Public Class Materials
 
     Public Shared Function ChooseElement() As Element
         Dim FormChooseElement As New FormChooseElement
-        ' ShowDialog blocks until the form closes. Closing without a click leaves ElementChoice
-        ' unset by this call.
+        ' ShowDialog blocks until the form closes. ElementChoice is cleared first, so closing
+        ' without a click returns Nothing.
+        ElementChoice = Nothing
         FormChooseElement.ShowDialog()
+        FormChooseElement.Dispose()
         Return ElementChoice
     End Function
 End Class
@@ -52,7 +54,9 @@ Public Class Periodic_Table
 
     Public Shared Function ChooseElement() As Element
         Dim FormChooseElement As New FormChooseElement
+        ElementChoice = Nothing
         FormChooseElement.ShowDialog()
+        FormChooseElement.Dispose()
         Return ElementChoice
     End Function
 
