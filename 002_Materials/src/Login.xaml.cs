@@ -38,6 +38,7 @@ namespace Materials
                     if (ee.HasError)
                     {
                         MessageBox.Show(ee.Error.Message);
+                        ee.MarkErrorAsHandled();
                         return;
                     }
 

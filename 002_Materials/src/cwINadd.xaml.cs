@@ -100,6 +100,7 @@ namespace Materials
                     if (ee.Error != null)
                     {
                         MessageBox.Show(ee.Error.Message);
+                        ee.MarkErrorAsHandled();
                         return;
                     }
 

@@ -139,6 +139,7 @@ namespace Materials
                         if (ee.Error != null)
                         {
                             MessageBox.Show(ee.Error.Message);
+                            ee.MarkErrorAsHandled();
                         }
                         else
                         {
