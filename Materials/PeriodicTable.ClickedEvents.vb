@@ -5,8 +5,6 @@ Imports System.Environment
 
 Namespace Materials
 Partial Public Class PeriodicTable
-    Inherits System.Windows.Forms.UserControl
-
 #Region "Element Display Clicked Events"
 
     ''' <summary>

@@ -1,7 +1,5 @@
 Namespace Materials
 Partial Public Class PeriodicTable
-    Inherits System.Windows.Forms.UserControl
-
     ''' <summary>
     ''' Runs once when the control loads. It gives every tile its element and then selects the first
     ''' property. The rest of this class assumes the tile named ElementDisplayN holds atomic number

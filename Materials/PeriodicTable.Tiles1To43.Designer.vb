@@ -1,7 +1,5 @@
 Namespace Materials
 Partial Class PeriodicTable
-    Inherits System.Windows.Forms.UserControl
-
     Friend WithEvents ElementDisplay1 As Global.Materials.ElementDisplay
     Friend WithEvents ElementDisplay2 As Global.Materials.ElementDisplay
     Friend WithEvents ElementDisplay3 As Global.Materials.ElementDisplay

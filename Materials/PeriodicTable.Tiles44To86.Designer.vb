@@ -1,7 +1,5 @@
 Namespace Materials
 Partial Class PeriodicTable
-    Inherits System.Windows.Forms.UserControl
-
     Friend WithEvents ElementDisplay44 As Global.Materials.ElementDisplay
     Friend WithEvents ElementDisplay45 As Global.Materials.ElementDisplay
     Friend WithEvents ElementDisplay46 As Global.Materials.ElementDisplay

@@ -1,7 +1,5 @@
 Namespace Materials
 Partial Class PeriodicTable
-    Inherits System.Windows.Forms.UserControl
-
     Friend WithEvents ElementDisplay87 As Global.Materials.ElementDisplay
     Friend WithEvents ElementDisplay88 As Global.Materials.ElementDisplay
     Friend WithEvents ElementDisplay89 As Global.Materials.ElementDisplay
