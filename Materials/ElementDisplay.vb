@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.Control
-
 Namespace Materials
 Public Class ElementDisplay
     Public Data As New Element

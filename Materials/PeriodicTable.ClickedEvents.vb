@@ -1,8 +1,5 @@
 Option Explicit On
 
-Imports My.Resources
-Imports System.Environment
-
 Namespace Materials
 Partial Public Class PeriodicTable
 #Region "Element Display Clicked Events"
