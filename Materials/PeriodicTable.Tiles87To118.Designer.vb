@@ -41,7 +41,5 @@ Partial Class PeriodicTable
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
-
-    Public Event Clicked As PeriodicTable.ClickedEventHandler
 End Class
 End Namespace

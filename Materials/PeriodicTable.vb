@@ -34,6 +34,8 @@ Partial Public Class PeriodicTable
 
 #Region "Clicked Event"
 
+    Public Event Clicked As PeriodicTable.ClickedEventHandler
+
 #End Region
 
 End Class
