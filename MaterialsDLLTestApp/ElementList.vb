@@ -8,10 +8,7 @@ Public Class ElementList
         If Screen.PrimaryScreen.WorkingArea.Width < 1190 Then WindowState = FormWindowState.Maximized
 
         ' Set an array of all elements and store in DataGridView
-        Dim Table As New Periodic_Table
-        Dim Elem As New Element
-
-        For Each Elem In Periodic_Table.Elements
+        For Each Elem As Element In Periodic_Table.Elements
             ' Rows.Add fills cells by position, so this argument order must match the designer's
             ' column order. A reordered argument or column would put values under the wrong
             ' header.
