@@ -53,11 +53,7 @@ Public Class Periodic_Table
     End Function
 
     Public Shared Function ChooseElement() As Element
-        Dim FormChooseElement As New FormChooseElement
-        ElementChoice = Nothing
-        FormChooseElement.ShowDialog()
-        FormChooseElement.Dispose()
-        Return ElementChoice
+        Return Materials.ChooseElement()
     End Function
 
 
